@@ -108,6 +108,23 @@ Public Module Ui
         Return App.mainform
     End Function
 
+    ''' <summary>Closes every form and starts the main window again, as the next start of the program.</summary>
+    Public Function Restart() As mainform
+        For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            openForm.Dispose()
+        Next
+        Return Start()
+    End Function
+
+    ''' <summary>Configures a user through a main window user button and NewUser.</summary>
+    Public Sub AddUser(userButton As Button, name As String, Optional password As String = "", Optional confirm As String = Nothing)
+        Click(userButton)
+        App.NewUser.txtUserName.Text = name
+        App.NewUser.txtUserPassword.Text = password
+        App.NewUser.txtUserPswdConfirm.Text = If(confirm, password)
+        Click(App.NewUser.FirstUserOKButton)
+    End Sub
+
     ''' <summary>Clicks a button as a user would.</summary>
     Public Sub Click(button As Button)
         button.PerformClick()
