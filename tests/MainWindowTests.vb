@@ -86,7 +86,7 @@ Public Class MainWindowTests
                 Click(App.FetchPswdForm.PswdOKButton)
                 Assert.True(App.BudgetMenu.Visible)
                 Assert.Equal("Alice", App.BudgetMenu.lblUser.Text)
-                Assert.Equal("Alice", GlobalSelectedUserName)
+                Assert.Equal("Alice", mainform.GlobalSelectedUserName)
             End Sub)
     End Sub
 

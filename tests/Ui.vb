@@ -95,7 +95,7 @@ Public Module Ui
                 Dim text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                 Messages.Add(text)
                 File.AppendAllText("msgbox.log", text & vbLf)
-                box.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), System.Windows.Forms.DialogResult.OK)
+                box.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             End If
         Next
     End Sub
@@ -104,6 +104,16 @@ Public Module Ui
     Public Function Start() As mainform
         Messages.Clear()
         Answers.Clear()
+        ' A new process starts with mainform's Shared fields at their defaults.
+        For Each field In GetType(mainform).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If field.FieldType.IsArray Then
+                Dim old = CType(field.GetValue(Nothing), Array)
+                field.SetValue(Nothing, Array.CreateInstance(field.FieldType.GetElementType(),
+                    Enumerable.Range(0, old.Rank).Select(Function(d) old.GetLength(d)).ToArray()))
+            Else
+                field.SetValue(Nothing, If(field.FieldType.IsValueType, Activator.CreateInstance(field.FieldType), Nothing))
+            End If
+        Next
         App.mainform.Show()
         Return App.mainform
     End Function
@@ -123,6 +133,25 @@ Public Module Ui
         App.NewUser.txtUserPassword.Text = password
         App.NewUser.txtUserPswdConfirm.Text = If(confirm, password)
         Click(App.NewUser.FirstUserOKButton)
+    End Sub
+
+    ''' <summary>Starts the program with a first user, Alice, and signs her in: BudgetMenu is shown.</summary>
+    Public Function SignIn() As BudgetMenu
+        AddUser(Start().FirstUserButton, "Alice")
+        Click(App.mainform.FirstUserButton)
+        Return App.BudgetMenu
+    End Function
+
+    ''' <summary>From BudgetMenu, saves the signed-in user's pay periods through ConfigForm and PayPeriods.</summary>
+    Public Sub SetPayPeriods(ParamArray descriptions() As String)
+        Click(App.BudgetMenu.ConfigButton)
+        Click(App.ConfigForm.Config1Button)
+        Dim boxes = {App.PayPeriods.txtPayPeriod1, App.PayPeriods.txtPayPeriod2, App.PayPeriods.txtPayPeriod3, App.PayPeriods.txtPayPeriod4,
+                     App.PayPeriods.txtPayPeriod5, App.PayPeriods.txtPayPeriod6, App.PayPeriods.txtPayPeriod7}
+        For i = 0 To 6
+            boxes(i).Text = If(i < descriptions.Length, descriptions(i), "")
+        Next
+        Click(App.PayPeriods.PayPeriodsButton)
     End Sub
 
     ''' <summary>Clicks a button as a user would.</summary>
