@@ -150,6 +150,15 @@ Public Class ConfigurationTests
                               "Invalid Bill Description (too short or contains invalid characters)",
                               "Invalid Bill Amount"}, Messages)
                 Assert.Equal({"Rent|900"}, Sql("SELECT ExpenseDescription, ExpenseAmt FROM Bills"))
+
+                ' Fifteen bills fill every row: no more can be added.
+                For i = 1 To 14
+                    Sql("INSERT INTO Bills (UserName, ExpenseDescription, ExpenseAmt) VALUES ('Alice', ?, '1')", "Bill " & Chr(64 + i))
+                Next
+                Click(bills.BackButton8)
+                Click(App.ConfigForm.Config2Button)
+                Assert.True(App.ConfigBills.txtRecurringBill15.Visible)
+                Assert.False(App.ConfigBills.txtNewBillDescription.Visible)
             End Sub)
     End Sub
 
