@@ -59,8 +59,10 @@ Public Class NewUser
         ' Only "1" is checked here; any other number fills the second user's slot and button.
         If UserNumberAsString = "1" Then
             mainform.GlobalUserName1 = EnteredUserName
+            mainform.GlobalUser1Password = EnteredUserPswd1
         Else
             mainform.GlobalUserName2 = EnteredUserName
+            mainform.GlobalUser2Password = EnteredUserPswd1
         End If
 
         'Set the new password

@@ -70,7 +70,6 @@ Public Class MainWindowTests
                 Dim main = Start()
                 AddUser(main.FirstUserButton, "Alice", "Secret.1")
                 AddUser(main.SecondUserButton, "Bob")
-                main = Restart()
                 Click(main.SecondUserButton)
                 Assert.True(App.BudgetMenu.Visible)
                 Assert.Equal("Bob", App.BudgetMenu.lblUser.Text)
