@@ -11,14 +11,16 @@ Public Class ReportForm
     End Sub
 
     Private Sub CriteriaTypeSelection_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CriteriaTypeSelection.SelectedIndexChanged
-        StatusSelection.Visible = (CriteriaTypeSelection.Text = "Expense record")
-        lblStatusTitle.Visible = StatusSelection.Visible
+        Dim ExpenseRecord As Boolean = (CriteriaTypeSelection.Text = "Expense record")
+        StatusSelection.Visible = ExpenseRecord
+        lblStatusTitle.Visible = ExpenseRecord
     End Sub
 
     ' Index 4 lists all records, so no search text is asked for.
     Private Sub MethodSelection_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MethodSelection.SelectedIndexChanged
-        txtSearchField.Visible = (MethodSelection.SelectedIndex <> 4)
-        lblTypeVerbiage.Visible = txtSearchField.Visible
+        Dim SearchText As Boolean = (MethodSelection.SelectedIndex <> 4)
+        txtSearchField.Visible = SearchText
+        lblTypeVerbiage.Visible = SearchText
     End Sub
 
     Private Sub SearchButton14_Click(sender As Object, e As EventArgs) Handles SearchButton14.Click

@@ -158,6 +158,7 @@ Public Class ReportingTests
                              {report.TimeframeSelection.Text, report.FromMonthSelection.Text, report.FromYearSelection.Text, report.ThruMonthSelection.Text,
                               report.ThruYearSelection.Text, report.CriteriaTypeSelection.Text, report.MethodSelection.Text, report.StatusSelection.Text, report.txtSearchField.Text})
                 Assert.True(report.Panel1.Visible And report.FromMonthSelection.Visible And report.StatusSelection.Visible And Not report.PictureBox2.Visible)
+                Assert.True(report.lblStatusTitle.Visible And report.lblTypeVerbiage.Visible)
 
                 Search(2, 2, 4)
                 Click(App.RptResults2.BackButton13)
