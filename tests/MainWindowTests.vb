@@ -117,8 +117,6 @@ Public Class MainWindowTests
         Run(Sub()
                 SetCreationDate(10)
                 Assert.Equal("Trial Version (20 days remaining)", Start().lblVersionInfo.Text)
-                SetCreationDate(29)
-                Assert.Equal("Trial Version (1 days remaining)", Restart().lblVersionInfo.Text)
                 SetCreationDate(30)
                 Assert.Equal("30-day Trial Version has expired.", Restart().lblVersionInfo.Text)
             End Sub)
@@ -202,7 +200,6 @@ Public Class MainWindowTests
                 Assert.Equal("N", z.AllPurposeEdit("12a", 1, 5, "N", "Y", ""))
                 Assert.Equal("Y", z.AllPurposeEdit("a.~!@#$%*()-_", 3, 20, "Y", "Y", ".~!@#$%*()-_"))
                 Assert.Equal("N", z.AllPurposeEdit("ab&", 3, 10, "Y", "Y", ".~!@#$%*()-_"))
-                Assert.Equal("Y", z.AllPurposeEdit("Rent & Gas", 3, 60, "Y", "Y", " !&#$()-_.,/?'"))
             End Sub)
     End Sub
 

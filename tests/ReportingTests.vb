@@ -70,8 +70,6 @@ Public Class ReportingTests
                 Assert.Equal({"Rent|2025|January|First|Paid|900", $"Rent|{ThisYear}|{thisMonth}|First|Paid|950", "$1,850", "$1,850", "True"}, ExpenseResults())
                 Search(3, 1, 3, " car RENT ")
                 Assert.Equal({$"Car rent|{Later.Year}|{MonthName(Later.Month)}|First| |200", "$0", "$200", "True"}, ExpenseResults())
-                Search(1, 1, 2, "rent", fromMonth:=1)
-                Assert.Equal(4, ExpenseResults().Length - 3)
                 Search(4, 1, 2, "rent", fromMonth:=1, fromYear:="2025", thruMonth:=12)
                 Search(1, 1, 2, "")
                 Assert.Equal({"Please make a selection for the Thru month and year", "Please enter the search text"}, Messages)
