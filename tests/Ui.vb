@@ -76,9 +76,7 @@ Public Module Ui
                     failure = ex
                 Finally
                     watcher.Dispose()
-                    For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        openForm.Dispose()
-                    Next
+                    DisposeForms()
                 End Try
             End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
@@ -120,11 +118,15 @@ Public Module Ui
 
     ''' <summary>Closes every form and starts the main window again, as the next start of the program.</summary>
     Public Function Restart() As mainform
+        DisposeForms()
+        Return Start()
+    End Function
+
+    Private Sub DisposeForms()
         For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
             openForm.Dispose()
         Next
-        Return Start()
-    End Function
+    End Sub
 
     ''' <summary>Configures a user through a main window user button and NewUser.</summary>
     Public Sub AddUser(userButton As Button, name As String, Optional password As String = "", Optional confirm As String = Nothing)
