@@ -566,6 +566,18 @@ ConfirmedDelete:
 
 
 
+    ' Mono raises no CellClick after a click on a row header and leaves CurrentRow where it was:
+    ' the selected row is made current (which drops its selection, so it is selected again) and
+    ' CellClick's handler runs here. On .NET, where CellClick has run, this changes nothing.
+    Private Sub ExpensesGrid_MouseUp(sender As Object, e As MouseEventArgs) Handles ExpensesGrid.MouseUp
+        If ExpensesGrid.SelectedRows.Count = 1 Then
+            Dim R As Integer = ExpensesGrid.SelectedRows(0).Index
+            ExpensesGrid.CurrentCell = ExpensesGrid(0, R)
+            ExpensesGrid.Rows(R).Selected = True
+        End If
+        ExpensesGrid_CellClick(sender, Nothing)
+    End Sub
+
     Private Sub IncomeGrid_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles IncomeGrid.CellClick
         Dim R As Integer
         R = IncomeGrid.CurrentRow.Index
@@ -606,6 +618,15 @@ ConfirmedDelete:
 
         End If
 
+    End Sub
+
+    Private Sub IncomeGrid_MouseUp(sender As Object, e As MouseEventArgs) Handles IncomeGrid.MouseUp
+        If IncomeGrid.SelectedRows.Count = 1 Then
+            Dim R As Integer = IncomeGrid.SelectedRows(0).Index
+            IncomeGrid.CurrentCell = IncomeGrid(0, R)
+            IncomeGrid.Rows(R).Selected = True
+        End If
+        IncomeGrid_CellClick(sender, Nothing)
     End Sub
 
     Private Sub ChgIncomeRecButton_Click(sender As Object, e As EventArgs) Handles ChgIncomeRecButton.Click

@@ -35,11 +35,14 @@ Public Class BudgetTests
             Function(row) String.Join("|", row.Cells.Cast(Of DataGridViewCell)().Where(Function(c) c.Visible).Select(Function(c) c.Value))).ToArray()
     End Function
 
-    ' Selects a whole grid row, as a click on its row header does, through the grid's CellClick event.
+    ' Clicks a grid row's header as Mono does it: another row stays current, the row is only
+    ' selected, then the grid raises MouseUp (no CellClick).
     Friend Shared Sub SelectRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid(0, row)
+        grid.CurrentCell = grid(0, If(row = 0, 1, 0))
+        grid.ClearSelection()
         grid.Rows(row).Selected = True
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+        GetType(DataGridView).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
+            {New MouseEventArgs(MouseButtons.Left, 1, 2, grid.GetRowDisplayRectangle(row, False).Top + 2, 0)})
     End Sub
 
     ' Double-clicks a grid cell through the grid's CellDoubleClick event.
@@ -150,9 +153,10 @@ Public Class BudgetTests
         NewDatabase()
         Run(Sub()
                 SignInWithPayPeriods()
+                AddRow("Alice", "2026", "03", "2", "I", "Bonus", "200")
                 AddRow("Alice", "2026", "03", "2", "I", "Salary", "3000")
                 Dim budget = OpenBudget(2)
-                SelectRow(budget.IncomeGrid, 0)
+                SelectRow(budget.IncomeGrid, 1)
                 Click(budget.ChgIncomeRecButton)
                 Dim update = App.UpdtIncomeRec
                 Assert.Equal({"Salary", "3000", "Second", "03-March", "2026"},
@@ -160,20 +164,20 @@ Public Class BudgetTests
                 update.txtIncomeDescription.Text = "Pay check"
                 update.txtIncomeAmt.Text = "3100"
                 Click(update.Updt4Button)
-                Assert.Equal({"Pay check|3,100", "Total|3,100"}, GridRows(App.DisplayBudget.IncomeGrid))
+                Assert.Equal({"Bonus|200", "Pay check|3,100", "Total|3,300"}, GridRows(App.DisplayBudget.IncomeGrid))
 
-                SelectRow(App.DisplayBudget.IncomeGrid, 0)
+                SelectRow(App.DisplayBudget.IncomeGrid, 1)
                 Click(App.DisplayBudget.ChgIncomeRecButton)
                 update = App.UpdtIncomeRec
                 update.MonthSelection.SelectedIndex = 4
                 update.PayPeriodSelection.SelectedIndex = 0
                 Answer(DialogResult.No)
                 Click(update.Updt4Button)
-                Assert.Equal({"03|2|Second|Pay check|3100"}, Sql("SELECT BudgetMonth, PayPeriodSort, PayPeriodDescription, IncomeDescription, IncomeAmt FROM Budget"))
+                Assert.Equal({"03|2|Second|Bonus|200", "03|2|Second|Pay check|3100"}, Sql("SELECT BudgetMonth, PayPeriodSort, PayPeriodDescription, IncomeDescription, IncomeAmt FROM Budget ORDER BY 4"))
                 Answer(DialogResult.Yes)
                 Click(update.Updt4Button)
-                Assert.Equal({"05|1|First|2026"}, Sql("SELECT BudgetMonth, PayPeriodSort, PayPeriodDescription, BudgetYear FROM Budget"))
-                Assert.Equal({"Total|0"}, GridRows(App.DisplayBudget.IncomeGrid))
+                Assert.Equal({"03|2|Second|2026", "05|1|First|2026"}, Sql("SELECT BudgetMonth, PayPeriodSort, PayPeriodDescription, BudgetYear FROM Budget ORDER BY IncomeDescription"))
+                Assert.Equal({"Bonus|200", "Total|200"}, GridRows(App.DisplayBudget.IncomeGrid))
                 Assert.Equal(2, Messages.Count)
             End Sub)
     End Sub
@@ -183,18 +187,19 @@ Public Class BudgetTests
         NewDatabase()
         Run(Sub()
                 SignInWithPayPeriods()
+                AddRow("Alice", "2026", "03", "2", "E", "Gas", "50")
                 AddRow("Alice", "2026", "03", "2", "E", "Rent", "900", "WB")
                 Dim budget = OpenBudget(2)
-                SelectRow(budget.ExpensesGrid, 0)
+                SelectRow(budget.ExpensesGrid, 1)
                 Click(budget.ChgExpenseRecButton)
                 Dim update = App.UpdtExpenseRec
                 Assert.Equal({"Rent", "900", "Waiting for Bill"}, {update.txtExpenseDescription.Text, update.txtExpenseAmt.Text, update.StatusSelection.Text})
                 update.txtExpenseAmt.Text = "950"
                 update.StatusSelection.Text = "Check Written"
                 Click(update.Updt6Button)
-                Assert.Equal({"Rent|950|CW|03|2"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort FROM Budget"))
+                Assert.Equal({"Gas|50||03|2", "Rent|950|CW|03|2"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort FROM Budget ORDER BY 1"))
 
-                SelectRow(App.DisplayBudget.ExpensesGrid, 0)
+                SelectRow(App.DisplayBudget.ExpensesGrid, 1)
                 Click(App.DisplayBudget.ChgExpenseRecButton)
                 update = App.UpdtExpenseRec
                 update.txtExpenseDescription.Text = "Rent (May)"
@@ -203,10 +208,10 @@ Public Class BudgetTests
                 update.YearSelection.Text = "2027"
                 Answer(DialogResult.No)
                 Click(update.Updt6Button)
-                Assert.Equal({"Rent|950|CW|03|2"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort FROM Budget"))
+                Assert.Equal({"Gas|50||03|2", "Rent|950|CW|03|2"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort FROM Budget ORDER BY 1"))
                 Answer(DialogResult.Yes)
                 Click(update.Updt6Button)
-                Assert.Equal({"Rent (May)|950|PD|05|2|2027|Second"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort, BudgetYear, PayPeriodDescription FROM Budget"))
+                Assert.Equal({"Gas|50||03|2|2026|Second", "Rent (May)|950|PD|05|2|2027|Second"}, Sql("SELECT ExpenseDescription, ExpenseAmt, ExpenseStatus, BudgetMonth, PayPeriodSort, BudgetYear, PayPeriodDescription FROM Budget ORDER BY 1"))
             End Sub)
     End Sub
 
