@@ -568,8 +568,10 @@ ConfirmedDelete:
 
     ' Mono raises no CellClick after a click on a row header and leaves CurrentRow where it was:
     ' the selected row is made current (which drops its selection, so it is selected again) and
-    ' CellClick's handler runs here. On .NET, where CellClick has run, this changes nothing.
+    ' CellClick's handler runs here. On .NET, where CellClick has run, this changes nothing. A
+    ' double-click that opened an edit form has closed this one before the button is released.
     Private Sub ExpensesGrid_MouseUp(sender As Object, e As MouseEventArgs) Handles ExpensesGrid.MouseUp
+        If IsDisposed Then Exit Sub
         If ExpensesGrid.SelectedRows.Count = 1 Then
             Dim R As Integer = ExpensesGrid.SelectedRows(0).Index
             ExpensesGrid.CurrentCell = ExpensesGrid(0, R)
@@ -621,6 +623,7 @@ ConfirmedDelete:
     End Sub
 
     Private Sub IncomeGrid_MouseUp(sender As Object, e As MouseEventArgs) Handles IncomeGrid.MouseUp
+        If IsDisposed Then Exit Sub
         If IncomeGrid.SelectedRows.Count = 1 Then
             Dim R As Integer = IncomeGrid.SelectedRows(0).Index
             IncomeGrid.CurrentCell = IncomeGrid(0, R)

@@ -41,14 +41,20 @@ Public Class BudgetTests
         grid.CurrentCell = grid(0, If(row = 0, 1, 0))
         grid.ClearSelection()
         grid.Rows(row).Selected = True
-        GetType(DataGridView).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
-            {New MouseEventArgs(MouseButtons.Left, 1, 2, grid.GetRowDisplayRectangle(row, False).Top + 2, 0)})
+        MouseUp(grid, 2, grid.GetRowDisplayRectangle(row, False).Top + 2)
     End Sub
 
-    ' Double-clicks a grid cell through the grid's CellDoubleClick event.
+    ' Double-clicks a grid cell through the grid's CellDoubleClick event, then the button's release
+    ' raises MouseUp, as in the running program.
     Friend Shared Sub DoubleClickCell(grid As DataGridView, column As Integer, row As Integer)
         grid.CurrentCell = grid(column, row)
+        Dim place = grid.GetCellDisplayRectangle(column, row, False).Location
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+        MouseUp(grid, place.X + 2, place.Y + 2)
+    End Sub
+
+    Private Shared Sub MouseUp(grid As DataGridView, x As Integer, y As Integer)
+        GetType(DataGridView).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
     <Fact>
