@@ -62,12 +62,16 @@ Public Class ChgPswdForm
         Dim Olecmd1 As New OleDbCommand(SqlString1, BudAccessConnection)
         Olecmd1.Parameters.AddWithValue("@UserPassword", If(ReturnCode1, ""))
         Olecmd1.Parameters.AddWithValue("@UserName", If(mainform.GlobalSelectedUserName, ""))
+        ' A failed update shows its message and leaves the password as it was, here and in the
+        ' database.
         Try
             Olecmd1.ExecuteNonQuery()
-            Olecmd1.Dispose()
-            BudAccessConnection.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            Olecmd1.Dispose()
+            BudAccessConnection.Close()
         End Try
         'Now apply the same change to the global variable that holds the password
         If mainform.GlobalSelectedUserNumber = "1" Then

@@ -118,8 +118,10 @@ Public Class DisplayBudget
             sID = reader("ID").ToString
             sDescription = reader("IncomeDescription").ToString()
             sAmt = reader("IncomeAmt").ToString
-            ' CInt throws InvalidCastException on an empty or non-numeric amount, which aborts the
-            ' load. A value ending in .5 rounds to the even integer, so "12.5" adds 12.
+            ' An empty amount counts as 0. CInt throws InvalidCastException on a non-numeric
+            ' amount, which aborts the load. A value ending in .5 rounds to the even integer, so
+            ' "12.5" adds 12.
+            If sAmt = "" Then sAmt = "0"
             IncAmt = CInt(sAmt)
 
             GlobalTotalIncomeAmt = GlobalTotalIncomeAmt + IncAmt
@@ -270,6 +272,7 @@ Public Class DisplayBudget
             sDescription = reader("ExpenseDescription").ToString()
             sStatus = reader("ExpenseStatus").ToString
             sAmt = reader("ExpenseAmt").ToString
+            If sAmt = "" Then sAmt = "0"
             ExpAmt = CInt(sAmt)
             ExpenseTotal = ExpenseTotal + ExpAmt
 

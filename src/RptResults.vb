@@ -33,6 +33,8 @@ Public Class RptResults
             ExpFullDescription = reader("ExpenseDescription").ToString
             ExpStatus = reader("ExpenseStatus").ToString
             FixedExpenseAmt = reader("ExpenseAmt").ToString
+            ' An empty amount counts as 0.
+            If FixedExpenseAmt = "" Then FixedExpenseAmt = "0"
             SortCategory = reader("PayPeriodDescription").ToString
             YearSort = reader("BudgetYear").ToString
             MonthSort = reader("BudgetMonth").ToString

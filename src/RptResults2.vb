@@ -108,6 +108,7 @@ Public Class RptResults2
             RecIDVar = DBReader1.Item("ID").ToString
             SourceOfIncomeVar = DBReader1.Item("IncomeDescription").ToString
             ExpenseAmtVar = DBReader1.Item("IncomeAmt").ToString
+            If ExpenseAmtVar = "" Then ExpenseAmtVar = "0"
             PayPeriodVar = DBReader1.Item("PayPeriodDescription").ToString
             BudgetYearVar = DBReader1.Item("BudgetYear").ToString
             BudgetMonthVar = DBReader1.Item("BudgetMonth").ToString

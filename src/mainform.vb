@@ -170,10 +170,10 @@ Public Class mainform
             MsgBox("30-day trial period has expired.  I invite you to use the About button to purchase and license MyBudgets.")
         Else
 
-            ' Only a count of exactly 1 leads to setting up the second user. Every other count
-            ' takes the sign-in path.
-            If GlobalTotalUsersCount = 1 Then
-                NewUser.lblTitle1.Text = "Configure the second user"
+            ' A count below 2 leads to setting up a user; with none yet, the new one is the first.
+            ' A count of 2 or more takes the sign-in path.
+            If GlobalTotalUsersCount < 2 Then
+                NewUser.lblTitle1.Text = If(GlobalTotalUsersCount = 0, "Configure the first user", "Configure the second user")
                 NewUser.Show()
                 NewUser.Focus()
             Else

@@ -69,6 +69,8 @@ Public Class BudgetTests
                 AddRow("Alice", "2026", "03", "2", "I", "Salary", "3000")
                 AddRow("Alice", "2026", "03", "2", "E", "Rent", "1200", "PD")
                 AddRow("Alice", "2026", "03", "2", "E", "Food", "2000", "WB")
+                AddRow("Alice", "2026", "03", "2", "I", "Bonus", "")
+                AddRow("Alice", "2026", "03", "2", "E", "Gas", "")
                 AddRow("Alice", "2026", "03", "1", "E", "Other period", "5")
                 AddRow("Alice", "2026", "04", "2", "E", "Other month", "5")
                 AddRow("Alice", "2025", "03", "2", "I", "Other year", "5")
@@ -86,8 +88,8 @@ Public Class BudgetTests
 
                 Dim budget = OpenBudget(2)
                 Assert.Equal("Pay period for March of 2026 (Second)", budget.lblBudgetingPayPeriod.Text)
-                Assert.Equal({"Salary|3,000", "Total|3,000"}, GridRows(budget.IncomeGrid))
-                Assert.Equal({"Food|Waiting for bill |2,000", "Rent|Paid|1,200", "Z-Remaining|N/A|-200", "Total|N/A|3,000"}, GridRows(budget.ExpensesGrid))
+                Assert.Equal({"Bonus|0", "Salary|3,000", "Total|3,000"}, GridRows(budget.IncomeGrid))
+                Assert.Equal({"Food|Waiting for bill |2,000", "Gas| |0", "Rent|Paid|1,200", "Z-Remaining|N/A|-200", "Total|N/A|3,000"}, GridRows(budget.ExpensesGrid))
                 Assert.Equal({"2026", "03", "2", "Second"}, {GlobalValue("GlobalSelectedBudgetYear"), GlobalValue("GlobalSelectedBudgetMonth"),
                                                               GlobalValue("GlobalSelectedBudgetPayPeriodSort"), GlobalValue("GlobalSelectedBudgetPPDescription")})
             End Sub)

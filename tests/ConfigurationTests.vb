@@ -60,6 +60,13 @@ Public Class ConfigurationTests
                               "Passwords don't match!",
                               "The two password fields must either be BOTH left blank or BOTH entered."}, Messages)
                 Assert.Equal("", StoredPassword())
+
+                ' A failed update changes the password nowhere and reports no success.
+                Sql("ALTER TABLE HomoSapiens RENAME TO Humans")
+                ChangePassword("abc")
+                Sql("ALTER TABLE Humans RENAME TO HomoSapiens")
+                Assert.DoesNotContain("Password updated.", Messages)
+                Assert.Equal("", mainform.GlobalUser1Password)
             End Sub)
     End Sub
 

@@ -41,6 +41,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub J2_SecondUserButtonWithNoUsersConfiguresTheFirst()
+        NewDatabase()
+        Run(Sub()
+                Dim main = Start()
+                AddUser(main.SecondUserButton, "Alice")
+                Assert.False(App.BudgetMenu.Visible)
+                Assert.Equal("Alice", main.FirstUserButton.Text)
+                Assert.Equal({"Alice|1"}, Sql("SELECT UserName, UserNumber FROM HomoSapiens"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J2_BadUserInputIsRefusedAndNothingStored()
         NewDatabase()
         Run(Sub()

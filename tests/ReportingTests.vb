@@ -47,12 +47,13 @@ Public Class ReportingTests
         Run(Sub()
                 BudgetTests.SignInWithPayPeriods()
                 AddRecords()
+                BudgetTests.AddRow("Alice", "2025", "02", "1", "E", "Rent deposit", "", "PD")
                 Click(App.BudgetMenu.ReportingButton)
                 Click(App.ReportForm.SearchButton14)
                 Assert.Equal({"Please make a selection for the time frame"}, Messages)
                 Assert.False(App.RptResults.Visible)
                 Search(4, 1, 2, "RENT", fromMonth:=1, fromYear:="2025", thruMonth:=12, thruYear:="2025")
-                Assert.Equal({"Rent|2025|January|First|Paid|900", "$900", "$900", "True"}, ExpenseResults())
+                Assert.Equal({"Rent|2025|January|First|Paid|900", "Rent deposit|2025|February|First|Paid|0", "$900", "$900", "True"}, ExpenseResults())
             End Sub)
     End Sub
 
@@ -84,9 +85,11 @@ Public Class ReportingTests
         Run(Sub()
                 BudgetTests.SignInWithPayPeriods()
                 AddRecords()
+                BudgetTests.AddRow("Alice", "2025", "01", "2", "I", "Tips", "")
                 Search(1, 2, 4, status:=0)
                 Dim results = App.RptResults2
-                Assert.Equal({"Salary|2025|January|Second|3,000", $"Rent income|{ThisYear}|{MonthName(Now.Month)}|First|500"}, BudgetTests.GridRows(results.SearchResults2Grid))
+                Assert.Equal({"Salary|2025|January|Second|3,000", "Tips|2025|January|Second|0", $"Rent income|{ThisYear}|{MonthName(Now.Month)}|First|500"},
+                             BudgetTests.GridRows(results.SearchResults2Grid))
                 Assert.Equal("$3,500", results.lblTotalAmt.Text)
             End Sub)
     End Sub
