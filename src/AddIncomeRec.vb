@@ -76,10 +76,12 @@ Public Class AddIncomeRec
         ' The pay period description is looked up with the same sort value bound just above, so
         ' the two stored columns always agree.
         DatabaseCommand.Parameters.AddWithValue("?", mainform.GlobalPayPeriodsDescriptionArray(CInt(mainform.GlobalSelectedBudgetPayPeriodSort)))
-        DatabaseCommand.ExecuteNonQuery()
-
-        ' drop the database connection and return to Display Budget
-        DatabaseConnection.Close()
+        ' drop the database connection, also after a failed insert, and return to Display Budget
+        Try
+            DatabaseCommand.ExecuteNonQuery()
+        Finally
+            DatabaseConnection.Close()
+        End Try
         Me.Close()
         DisplayBudget.Show()
         DisplayBudget.Focus()

@@ -1009,8 +1009,11 @@ Public Class ConfigBills
             ' OLE DB matches ? marks by position and ignores the name given here. Any added
             ' parameter must be added in the same order as its ? mark.
             cmd2.Parameters.AddWithValue("@UserName", mainform.GlobalSelectedUserName)
-            cmd2.ExecuteNonQuery()
-            cn2.Close()
+            Try
+                cmd2.ExecuteNonQuery()
+            Finally
+                cn2.Close()
+            End Try
 
         End If
 
@@ -1025,8 +1028,11 @@ Public Class ConfigBills
             delID = CInt(Delete(idx))
             SQL = "DELETE * FROM Bills where (ID3 = " & delID & ")"
             Dim cmd6 As New OleDb.OleDbCommand(SQL, cn6)
-            cmd6.ExecuteNonQuery()
-            cn6.Close()
+            Try
+                cmd6.ExecuteNonQuery()
+            Finally
+                cn6.Close()
+            End Try
 
         Next idx
 
@@ -1045,8 +1051,11 @@ Public Class ConfigBills
             ' in the description are doubled as in the insert.
             SQL = "UPDATE Bills SET ExpenseDescription = '" & Replace(KeepDesc, "'", "''") & "', " & "ExpenseAmt = '" & KeepAmt & "'" & " where (ID3 = " & CInt(KeepID) & ")"
             Dim cmd7 As New OleDb.OleDbCommand(SQL, cn7)
-            cmd7.ExecuteNonQuery()
-            cn7.Close()
+            Try
+                cmd7.ExecuteNonQuery()
+            Finally
+                cn7.Close()
+            End Try
 
         Next idx
 

@@ -51,10 +51,9 @@ Public Class NewUser
             Exit Sub
         End If
 
-        ' The count is raised before the insert, and the new user's number is the new count; e.g.
-        ' one existing user gives "2".
-        mainform.GlobalTotalUsersCount += 1
-        Dim UserNumberAsString As String = CStr(mainform.GlobalTotalUsersCount)
+        ' The new user's number is the count plus one; e.g. one existing user gives "2". The count
+        ' itself is raised only once the insert has succeeded.
+        Dim UserNumberAsString As String = CStr(mainform.GlobalTotalUsersCount + 1)
 
         ' Only "1" is checked here; any other number fills the second user's slot and button.
         If UserNumberAsString = "1" Then
@@ -88,9 +87,12 @@ Public Class NewUser
         cmd.Parameters.AddWithValue("?", EnteredUserName)
         cmd.Parameters.AddWithValue("?", HashPassword)
         cmd.Parameters.AddWithValue("?", UserNumberAsString)
-        cmd.ExecuteNonQuery()
-
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
+        mainform.GlobalTotalUsersCount += 1
 
         mainform.GlobalSelectedUserName = EnteredUserName
 

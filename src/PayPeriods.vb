@@ -175,8 +175,11 @@ Public Class PayPeriods
             Dim myCommandText = "DELETE * FROM PayPeriods where (UserName = ?)"
             Dim MyDbCommand As New OleDbCommand(myCommandText, MyDbConnection)
             MyDbCommand.Parameters.AddWithValue("@UserName", GlobalSelectedUserName)
-            MyDbCommand.ExecuteNonQuery()
-            MyDbConnection.Close()
+            Try
+                MyDbCommand.ExecuteNonQuery()
+            Finally
+                MyDbConnection.Close()
+            End Try
         End If
 
 
@@ -197,8 +200,11 @@ Public Class PayPeriods
             ' The loop index is saved as the sort key, so the stored order matches the line order
             ' on screen.
             MyDbCommand.Parameters.AddWithValue("@PayPeriodSort", CStr(MyLoopIndex))
-            MyDbCommand.ExecuteNonQuery()
-            MyDbConnection.Close()
+            Try
+                MyDbCommand.ExecuteNonQuery()
+            Finally
+                MyDbConnection.Close()
+            End Try
         Next
 
         'now reinitialize the number of pay periods configured by the user

@@ -76,8 +76,11 @@ Public Class ReplaceExpenseData
                 ThisUpdate.Parameters.AddWithValue("@ExpenseAmt", ReplaceAmt)
             End If
             ThisUpdate.Parameters.AddWithValue("@ID", ReplaceID)
-            ThisUpdate.ExecuteNonQuery()
-            ConnectionString.Close()
+            Try
+                ThisUpdate.ExecuteNonQuery()
+            Finally
+                ConnectionString.Close()
+            End Try
             Me.Close()
         Next
         RptResults.lblUser.Text = mainform.GlobalSelectedUserName

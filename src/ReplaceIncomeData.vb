@@ -65,8 +65,11 @@ Public Class ReplaceIncomeData
             ' OleDb ignores parameter names and binds by position, so parameters must be added in
             ' the same order as the ? marks: description, amount, then ID.
             objCommand.Parameters.AddWithValue("@ID", BudgetiD2)
-            objCommand.ExecuteNonQuery()
-            objConnection.Close()
+            Try
+                objCommand.ExecuteNonQuery()
+            Finally
+                objConnection.Close()
+            End Try
             Me.Close()
         Next
         RptResults2.lblUser.Text = mainform.GlobalSelectedUserName

@@ -109,9 +109,9 @@ Public Class RptResults
                 InternalSearchResultsGridTable(rowcount, 5) = FormatNumber(FixedExpenseAmt, 0)
                 InternalSearchResultsGridTable(rowcount, 6) = ID
                 rowcount = rowcount + 1
-                ' The loop stops once 499 rows are stored (indices 0 to 498), so
-                ' InternalSearchResultsGridTable must hold at least 499 rows of 7 columns.
-                If rowcount > 498 Then Exit Do
+                ' The loop stops once 501 rows are stored (indices 0 to 500), so
+                ' InternalSearchResultsGridTable must hold at least 501 rows of 7 columns.
+                If rowcount > 500 Then Exit Do
             End If
         Loop
         reader.Close()
@@ -119,7 +119,7 @@ Public Class RptResults
 
         ' On overflow the totals are zeroed and Replace ALL is hidden, so bulk replace cannot be
         ' opened from a truncated list.
-        If rowcount > 498 Then
+        If rowcount > 500 Then
             Dim row0 As String = "More than 500 records found matching your search criteria.  Refine your search."
             Dim row1 As String = ""
             Dim row2 As String = ""

@@ -166,9 +166,9 @@ Public Class RptResults2
                 ' its Budget record.
                 InternalSearchResults2GridTable(RecordNumberVar, 5) = RecIDVar
                 RecordNumberVar = RecordNumberVar + 1
-                ' The loop stops once 499 matches are stored (indexes 0 to 498), and that count is
+                ' The loop stops once 501 matches are stored (indexes 0 to 500), and that count is
                 ' what the display step treats as too many results.
-                If RecordNumberVar > 498 Then
+                If RecordNumberVar > 500 Then
                     Exit While
                 End If
 
@@ -183,7 +183,7 @@ Public Class RptResults2
         '****************************************************
         'Load up the search results grid
         '****************************************************
-        If RecordNumberVar > 498 Then
+        If RecordNumberVar > 500 Then
             ' When the cap is reached, only this message row is shown, Replace ALL is hidden and
             ' the total is zeroed, so no partial sum is displayed.
             Dim TooManyResults() As String = {"More than 500 records found matching your search criteria.  Refine your search.", "", "", _

@@ -53,12 +53,14 @@ Public Class UpdtBudgetAmt
 
             objCommand.ExecuteNonQuery()
 
-            objCommand.Dispose()
-            Conn.Close()
-
         Catch ex As Exception
 
             MsgBox(ex.Message) ' capture informative error message
+
+        Finally
+
+            objCommand.Dispose()
+            Conn.Close()
 
         End Try
 

@@ -60,10 +60,11 @@ Public Class UpdtDescription
         Command.Parameters.AddWithValue("@ID", RecordID)
         Try
             Command.ExecuteNonQuery()
-            Command.Dispose()
-            dbcon.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Command.Dispose()
+            dbcon.Close()
         End Try
 
         ' Runs whether or not the update succeeded.

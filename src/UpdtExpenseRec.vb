@@ -120,10 +120,11 @@ Public Class UpdtExpenseRec
         myUpdate.Parameters.AddWithValue("@ID", CType(lblPassID.Text, Integer))
         Try
             myUpdate.ExecuteNonQuery()
-            myUpdate.Dispose()                'close the command
-            myConnection.Close()              'Close the connection now
         Catch excep As Exception
             MsgBox(excep.Message)
+        Finally
+            myUpdate.Dispose()                'close the command
+            myConnection.Close()              'Close the connection now
         End Try
 
         ' This also runs after a failed update, so the screen closes once the error message is

@@ -146,11 +146,12 @@ Public Class UpdtIncomeRec
         ' budget display.
         Try
             command4.ExecuteNonQuery()
-            command4.Dispose()
-            connection4.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            command4.Dispose()
+            connection4.Close()
         End Try
 
         'Close the current form and load the Budget display screen

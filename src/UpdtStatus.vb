@@ -46,10 +46,11 @@ Public Class UpdtStatus
         cmd = New OleDbCommand(insertstring, con)
         Try
             cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            con.Close()
         Catch Excep As Exception
             MsgBox(Excep.Message)
+        Finally
+            cmd.Dispose()
+            con.Close()
         End Try
 
         ' Runs whether or not the update succeeded; a failure only shows its message first.

@@ -205,8 +205,9 @@ Public Class mainform
 
         GlobalDatabaseUserManualFileName = System.IO.Directory.GetCurrentDirectory() & "\MyBudgetsManual.PDF"
         ' At a drive root the working directory ends in "\", so "C:\" & "\MyBudgetsManual.PDF"
-        ' gives "C:\\MyBudgetsManual.PDF". This line collapses it to "C:\MyBudgetsManual.PDF".
-        GlobalDatabaseUserManualFileName = Replace(GlobalDatabaseUserManualFileName, "\\", "\")
+        ' gives "C:\\MyBudgetsManual.PDF". This line collapses it to "C:\MyBudgetsManual.PDF",
+        ' past the first character, so a share's leading "\\" stays.
+        GlobalDatabaseUserManualFileName = Strings.Left(GlobalDatabaseUserManualFileName, 1) & Replace(Mid(GlobalDatabaseUserManualFileName, 2), "\\", "\")
         If My.Computer.FileSystem.FileExists(GlobalDatabaseUserManualFileName) Then
             ' The file URI is passed to the shell, which opens it with the default PDF handler.
             Process.Start("file://" & GlobalDatabaseUserManualFileName)
