@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class AddExpenseRec
 
-    Private Sub txtAmt0_TextChanged(sender As Object, e As EventArgs) Handles txtExpenseAmt0.TextChanged
+    Private Sub txtExpenseAmt0_TextChanged(sender As Object, e As EventArgs) Handles txtExpenseAmt0.TextChanged
 
 
     End Sub
@@ -28,7 +28,7 @@ Public Class AddExpenseRec
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtExpenseAmt15.TextChanged
+    Private Sub txtExpenseAmt15_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtExpenseAmt15.TextChanged
 
     End Sub
 

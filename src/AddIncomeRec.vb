@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class AddIncomeRec
 
     ' if user decides to cancel - close and return to previous window
-    Private Sub Cancel1Button_Click(sender As Object, e As EventArgs) Handles Cancel6Button.Click
+    Private Sub Cancel6Button_Click(sender As Object, e As EventArgs) Handles Cancel6Button.Click
         ' Close does not end this handler, so the budget display is still shown and focused
         ' afterwards.
         Me.Close()

@@ -3,7 +3,7 @@ Public Class BudgetMenu
     ''' <summary>
     ''' Back only closes this menu.
     ''' </summary>
-    Private Sub ExitButton3_Click(sender As Object, e As EventArgs) Handles ExitButton4.Click
+    Private Sub ExitButton4_Click(sender As Object, e As EventArgs) Handles ExitButton4.Click
         Me.Close()
 
     End Sub

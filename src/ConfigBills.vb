@@ -13,14 +13,14 @@ Public Class ConfigBills
     ''' Close does not leave this method, so the lines after it still run and hand control back to
     ''' ConfigForm showing the current user name.
     ''' </summary>
-    Private Sub PswdMainBackButton_Click(sender As Object, e As EventArgs) Handles BackButton8.Click
+    Private Sub BackButton8_Click(sender As Object, e As EventArgs) Handles BackButton8.Click
         Me.Close()
         ConfigForm.lblHomoSapien.Text = mainform.GlobalSelectedUserName
         ConfigForm.Show()
         ConfigForm.Focus()
     End Sub
 
-    Private Sub TextBox21_TextChanged(sender As Object, e As EventArgs) Handles txtBillAmt11.TextChanged
+    Private Sub txtBillAmt11_TextChanged(sender As Object, e As EventArgs) Handles txtBillAmt11.TextChanged
 
     End Sub
 

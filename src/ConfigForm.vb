@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class ConfigForm
 
-    Private Sub ExitButton4_Click(sender As Object, e As EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(sender As Object, e As EventArgs) Handles BackButton.Click
         ' Close does not leave this handler, so the lines after it still run and pass the user
         ' name on.
         Close()

@@ -14,7 +14,7 @@ Public Class ConfigTemplates
     ''' Closes this form and brings ConfigForm back with the selected user's name. The lines after
     ''' Close still run within this handler.
     ''' </summary>
-    Private Sub PswdMainBackButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton11.Click
+    Private Sub BackButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton11.Click
 
         Me.Close()
         ConfigForm.lblHomoSapien.Text = mainform.GlobalSelectedUserName
@@ -22,7 +22,7 @@ Public Class ConfigTemplates
         ConfigForm.Focus()
     End Sub
 
-    Private Sub TextBox21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt5.TextChanged
+    Private Sub txtTemplateExpenseAmt5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt5.TextChanged
 
     End Sub
 
@@ -32,7 +32,7 @@ Public Class ConfigTemplates
     ''' then the pairing checks. The first failure shows a message and returns before anything is
     ''' touched in the database.
     ''' </summary>
-    Private Sub OKButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton11.Click
+    Private Sub OKButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton11.Click
 
         Dim TemplateExpenseAmt As String
         Dim TemplateExpenseDesc As String
@@ -284,7 +284,7 @@ Public Class ConfigTemplates
 
     End Sub
 
-    Private Sub txtTemplateExpense10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseDesc4.TextChanged
+    Private Sub txtTemplateExpenseDesc4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseDesc4.TextChanged
 
     End Sub
 
@@ -415,11 +415,11 @@ Public Class ConfigTemplates
 
     End Sub
 
-    Private Sub txtTemplateAmt14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt8.TextChanged
+    Private Sub txtTemplateExpenseAmt8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt8.TextChanged
 
     End Sub
 
-    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt12.TextChanged
+    Private Sub txtTemplateExpenseAmt12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTemplateExpenseAmt12.TextChanged
 
     End Sub
 

@@ -418,7 +418,7 @@ Public Class DisplayBudget
     ''' Deletes the selected expense row by its ID, then rebuilds the form. Summary rows are
     ''' skipped.
     ''' </summary>
-    Private Sub RecordDeleteButton_Click(sender As Object, e As EventArgs) Handles DelExpenseRecButton.Click
+    Private Sub DelExpenseRecButton_Click(sender As Object, e As EventArgs) Handles DelExpenseRecButton.Click
 
         ' user must confirm the delete
         Dim pressed = MsgBox("Are you sure you want to remove this budget record?", vbYesNo, "Delete Budget record")

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class NewUser
 
-    Private Sub FirstLogon_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub NewUser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub ExitButton_Click(sender As Object, e As EventArgs) Handles ExitButton.Click

@@ -3,7 +3,7 @@ Public Class PayPeriods
     ''' <summary>
     ''' The code after Close still runs to the end of this handler, which brings ConfigForm back.
     ''' </summary>
-    Private Sub ExitButton5_Click(sender As Object, e As EventArgs) Handles BackButton2.Click
+    Private Sub BackButton2_Click(sender As Object, e As EventArgs) Handles BackButton2.Click
         Me.Close()
         ConfigForm.lblHomoSapien.Text = GlobalSelectedUserName
         ConfigForm.Show()

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class ReplaceExpenseData
 
-    Private Sub txtExpenseDescription_TextChanged(sender As Object, e As EventArgs) Handles txtNewExpenseDescription.TextChanged
+    Private Sub txtNewExpenseDescription_TextChanged(sender As Object, e As EventArgs) Handles txtNewExpenseDescription.TextChanged
 
     End Sub
 

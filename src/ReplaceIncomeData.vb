@@ -1,7 +1,7 @@
 Public Class ReplaceIncomeData
     'Enables the user to replace search parameters with new data
 
-    Private Sub Back6Button_Click(sender As Object, e As EventArgs) Handles Cancel7Button.Click
+    Private Sub Cancel7Button_Click(sender As Object, e As EventArgs) Handles Cancel7Button.Click
         Me.Close()
         RptResults2.Show()
         RptResults2.Focus()
