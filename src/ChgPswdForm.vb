@@ -13,7 +13,7 @@ Public Class ChgPswdForm
         Dim AttemptPassword As String
         Dim AttemptPasswordConfirm As String
         Dim TempText1 As String
-        Dim ReturnCode1 As String
+        Dim EncryptedPassword As String
         Dim SqlString1 As String
 
         ' Both entries are trimmed, so a box holding only spaces counts as blank and removes the
@@ -49,9 +49,9 @@ Public Class ChgPswdForm
         'They didn't blow it, Set the new password to the table
         If Len(AttemptPassword) < 1 Then
             ' An empty string stored in UserPassword means the user has no password.
-            ReturnCode1 = ""    'Indicates a blank password
+            EncryptedPassword = ""    'Indicates a blank password
         Else
-            ReturnCode1 = ZFunctions.Encrypt(AttemptPassword)
+            EncryptedPassword = ZFunctions.Encrypt(AttemptPassword)
         End If
         Dim AccessStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mainform.GlobalDatabaseUNCName
         Dim BudAccessConnection As New OleDbConnection(AccessStr)
@@ -60,7 +60,7 @@ Public Class ChgPswdForm
         ' in the same order as the placeholders.
         SqlString1 = "UPDATE HomoSapiens SET UserPassword = ? where (UserName = ?)"
         Dim Olecmd1 As New OleDbCommand(SqlString1, BudAccessConnection)
-        Olecmd1.Parameters.AddWithValue("@UserPassword", If(ReturnCode1, ""))
+        Olecmd1.Parameters.AddWithValue("@UserPassword", If(EncryptedPassword, ""))
         Olecmd1.Parameters.AddWithValue("@UserName", If(mainform.GlobalSelectedUserName, ""))
         ' A failed update shows its message and leaves the password as it was, here and in the
         ' database.

@@ -46,7 +46,7 @@ Partial Class DisplayBudget
         Me.ExpenseAmt = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.BudgetBackButton = New System.Windows.Forms.Button()
-        Me.lblBudetingUser = New System.Windows.Forms.Label()
+        Me.lblBudgetingUser = New System.Windows.Forms.Label()
         Me.TemplateButton = New System.Windows.Forms.Button()
         Me.ChgIncomeRecButton = New System.Windows.Forms.Button()
         Me.DelIncomeRecButton = New System.Windows.Forms.Button()
@@ -251,16 +251,16 @@ Partial Class DisplayBudget
         Me.BudgetBackButton.Text = "Back"
         Me.BudgetBackButton.UseVisualStyleBackColor = False
         '
-        'lblBudetingUser
+        'lblBudgetingUser
         '
-        Me.lblBudetingUser.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBudetingUser.ForeColor = System.Drawing.Color.White
-        Me.lblBudetingUser.Location = New System.Drawing.Point(21, 50)
-        Me.lblBudetingUser.Name = "lblBudetingUser"
-        Me.lblBudetingUser.Size = New System.Drawing.Size(1162, 23)
-        Me.lblBudetingUser.TabIndex = 18
-        Me.lblBudetingUser.Text = "Placeholder"
-        Me.lblBudetingUser.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblBudgetingUser.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblBudgetingUser.ForeColor = System.Drawing.Color.White
+        Me.lblBudgetingUser.Location = New System.Drawing.Point(21, 50)
+        Me.lblBudgetingUser.Name = "lblBudgetingUser"
+        Me.lblBudgetingUser.Size = New System.Drawing.Size(1162, 23)
+        Me.lblBudgetingUser.TabIndex = 18
+        Me.lblBudgetingUser.Text = "Placeholder"
+        Me.lblBudgetingUser.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TemplateButton
         '
@@ -320,7 +320,7 @@ Partial Class DisplayBudget
         Me.Controls.Add(Me.DelIncomeRecButton)
         Me.Controls.Add(Me.ChgIncomeRecButton)
         Me.Controls.Add(Me.TemplateButton)
-        Me.Controls.Add(Me.lblBudetingUser)
+        Me.Controls.Add(Me.lblBudgetingUser)
         Me.Controls.Add(Me.BudgetBackButton)
         Me.Controls.Add(Me.ExpensesGrid)
         Me.Controls.Add(Me.Label1)
@@ -348,7 +348,7 @@ Partial Class DisplayBudget
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ExpensesGrid As System.Windows.Forms.DataGridView
     Friend WithEvents BudgetBackButton As System.Windows.Forms.Button
-    Friend WithEvents lblBudetingUser As System.Windows.Forms.Label
+    Friend WithEvents lblBudgetingUser As System.Windows.Forms.Label
     Friend WithEvents TemplateButton As System.Windows.Forms.Button
     Friend WithEvents ChgIncomeRecButton As System.Windows.Forms.Button
     Friend WithEvents DelIncomeRecButton As System.Windows.Forms.Button

@@ -203,7 +203,7 @@ Public Class DisplayBudget
         End Select
 
         ' Populate the user name and pay period description in the body of the display screen.
-        lblBudetingUser.Text = GlobalSelectedUserName
+        lblBudgetingUser.Text = GlobalSelectedUserName
         lblBudgetingPayPeriod.Text = "Pay period for " + sMonthName + " of " + GlobalSelectedBudgetYear + " (" + sPayPeriodDescription + ")"
 
         ChgIncomeRecButton.BackColor = Color.DarkGray
@@ -305,7 +305,7 @@ Public Class DisplayBudget
 
         ' Now that the expense array is populated, put the records in the expense table display.
         Dim ExpAmt2 As String
-        Dim Rows As Integer
+        Dim TotalRowAmt As Integer
 
         For r = 0 To r - 1
             ExpAmt2 = FormatNumber(iExpenses(r, 2), 0)
@@ -341,11 +341,11 @@ Public Class DisplayBudget
         End If
 
         'Now add the expense total row, with special processing indicator
-        Rows = ExpenseTotal + RemAmt
+        TotalRowAmt = ExpenseTotal + RemAmt
             ' ExpenseTotal + RemAmt always equals GlobalTotalIncomeAmt, so this row shows total
             ' income. For example, expenses of 2,200 plus a remaining 800 give 3,000.
             Dim srow(0 To 3) As String
-            srow = {"Total", "N/A", FormatNumber(Rows, 0), "NOPROCESS"}
+            srow = {"Total", "N/A", FormatNumber(TotalRowAmt, 0), "NOPROCESS"}
             ExpensesGrid.Rows.Add(srow)
 
             ' Set some text attributes to the total row
@@ -391,7 +391,7 @@ Public Class DisplayBudget
             End Select
 
             ' Populate the user name and pay period description in the body of the display screen.
-            lblBudetingUser.Text = GlobalSelectedUserName
+            lblBudgetingUser.Text = GlobalSelectedUserName
             lblBudgetingPayPeriod.Text = "Pay period for " + sMonthName + " of " + GlobalSelectedBudgetYear + " (" + sPayPeriodDescription + ")"
 
             ChgExpenseRecButton.BackColor = Color.DarkGray
@@ -1001,8 +1001,8 @@ ConfirmedDelete:
 
 ConfirmedTemplateLoad:
 
-        Dim dbb As New OleDb.OleDbConnection(connectionString)
-        dbb.Open()
+        Dim dbExpenseConnection As New OleDb.OleDbConnection(connectionString)
+        dbExpenseConnection.Open()
 
         ' Each INSERT commits on its own, so an exception partway through leaves the rows already
         ' added.
@@ -1021,7 +1021,7 @@ ConfirmedTemplateLoad:
 
             ' Placeholders bind by position: user, year, month, description, amount, pay period
             ' sort, pay period description.
-            Dim commandInsert As New OleDb.OleDbCommand(sqlQuery, dbb)
+            Dim commandInsert As New OleDb.OleDbCommand(sqlQuery, dbExpenseConnection)
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedUserName, ""))
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedBudgetYear, ""))
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedBudgetMonth, ""))
@@ -1032,11 +1032,11 @@ ConfirmedTemplateLoad:
             commandInsert.ExecuteNonQuery()
         Next
         ' Close connection
-        dbb.Close()
+        dbExpenseConnection.Close()
 
         ' Add income records next....
-        Dim dbE As New OleDb.OleDbConnection(connectionString)
-        dbE.Open()
+        Dim dbIncomeConnection As New OleDb.OleDbConnection(connectionString)
+        dbIncomeConnection.Open()
 
         For iii = 0 To (i - 1)
             sqlQuery =
@@ -1048,7 +1048,7 @@ ConfirmedTemplateLoad:
                     "(?, ?, ?, 'I', ?, ?, '', '', '', ?, ?)"
 
 
-            Dim commandInsert As New OleDb.OleDbCommand(sqlQuery, dbE)
+            Dim commandInsert As New OleDb.OleDbCommand(sqlQuery, dbIncomeConnection)
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedUserName, ""))
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedBudgetYear, ""))
             commandInsert.Parameters.AddWithValue("?", If(GlobalSelectedBudgetMonth, ""))
@@ -1060,7 +1060,7 @@ ConfirmedTemplateLoad:
 
         Next
         ' Close connection
-        dbE.Close()
+        dbIncomeConnection.Close()
 
         ' Refresh the screen with the new records....
 

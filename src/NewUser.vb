@@ -65,12 +65,12 @@ Public Class NewUser
         End If
 
         'Set the new password
-        Dim HashPassword As String
+        Dim EncryptedPassword As String
         ' A user with no password is stored with an empty string, not an encrypted value.
         If Len(EnteredUserPswd1) < 1 Then
-            HashPassword = ""
+            EncryptedPassword = ""
         Else
-            HashPassword = ZFunctions.Encrypt(EnteredUserPswd1)
+            EncryptedPassword = ZFunctions.Encrypt(EnteredUserPswd1)
         End If
 
         'Establish the database connection
@@ -79,13 +79,13 @@ Public Class NewUser
 
         con.Open()
 
-        Dim SQLupdate As String = "INSERT INTO HomoSapiens (UserName, UserPassword, UserNumber) VALUES (?, ?, ?)"
+        Dim SQLinsert As String = "INSERT INTO HomoSapiens (UserName, UserPassword, UserNumber) VALUES (?, ?, ?)"
 
-        Dim cmd As OleDbCommand = New OleDbCommand(SQLupdate, con)
+        Dim cmd As OleDbCommand = New OleDbCommand(SQLinsert, con)
         ' OLE DB binds ? placeholders by position, so these values must be added in the same
         ' column order as the INSERT.
         cmd.Parameters.AddWithValue("?", EnteredUserName)
-        cmd.Parameters.AddWithValue("?", HashPassword)
+        cmd.Parameters.AddWithValue("?", EncryptedPassword)
         cmd.Parameters.AddWithValue("?", UserNumberAsString)
         Try
             cmd.ExecuteNonQuery()

@@ -42,20 +42,20 @@ Public Class ReplaceExpenseData
         If Len(ReplaceDescription) > 0 And Len(ReplaceAmt) > 0 Then
             UpdateFlag = "B"
         End If
-        Dim connection As String
+        Dim ConnectionString As String
         Dim ReplaceID As Integer
-        Dim ConnectionString As OleDbConnection
+        Dim connection As OleDbConnection
         Dim ThisUpdate As OleDbCommand
         Dim CommandString As String
-        connection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mainform.GlobalDatabaseUNCName
+        ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mainform.GlobalDatabaseUNCName
         ' All purpose updated completed for one either / both Description or Amount. 
         ' We now must loop through all the records in the ResultsGrid and update
         For i = 0 To mainform.NumberOfSearchResultsFound - 1
             ' Column 6 of the search results table supplies the ID for the WHERE clause; with zero
             ' results found, no record is updated.
             ReplaceID = mainform.InternalSearchResultsGridTable(i, 6)
-            ConnectionString = New OleDbConnection(connection)
-            ConnectionString.Open()
+            connection = New OleDbConnection(ConnectionString)
+            connection.Open()
             Select Case UpdateFlag
                 Case "B"
                     CommandString = "UPDATE Budget SET ExpenseDescription = ?, ExpenseAmt = ? where (ID = ?)"
@@ -66,7 +66,7 @@ Public Class ReplaceExpenseData
                     CommandString = "UPDATE Budget SET ExpenseDescription = ?  where (ID = ?)"
 
             End Select
-            ThisUpdate = New OleDbCommand(CommandString, ConnectionString)
+            ThisUpdate = New OleDbCommand(CommandString, connection)
             ' OLE DB binds each ? by position, not by name, so parameters must be added in the
             ' same order as the placeholders: description, then amount, then ID.
             If UpdateFlag <> "A" Then
@@ -79,7 +79,7 @@ Public Class ReplaceExpenseData
             Try
                 ThisUpdate.ExecuteNonQuery()
             Finally
-                ConnectionString.Close()
+                connection.Close()
             End Try
             Me.Close()
         Next

@@ -74,8 +74,8 @@ Public Class RptResults2
         ' This replaces the designer text so the message says "source of income".
         lblScaryMessage.Text = "Replace ALL is a powerful (yet scary) option that will allow you change ALL of the source of income and/or amounts shown in these results to new values"
 
-        Dim SourceOfIncomeVar, BudgetYearVar, BudgetMonthVar, PayPeriodVar, ExpenseAmtVar, RecIDVar As String
-        Dim BudgetMonthWordVar, ExpenseAmtDisplay As String
+        Dim SourceOfIncomeVar, BudgetYearVar, BudgetMonthVar, PayPeriodVar, IncomeAmtVar, RecIDVar As String
+        Dim BudgetMonthWordVar, IncomeAmtDisplay As String
         Dim MonthSelectedVar As String
         Dim RecordNumberVar As Integer = 0
         Dim TotalAmount As Double = 0
@@ -107,8 +107,8 @@ Public Class RptResults2
             'Put the record fields into local variables, handling any nulls
             RecIDVar = DBReader1.Item("ID").ToString
             SourceOfIncomeVar = DBReader1.Item("IncomeDescription").ToString
-            ExpenseAmtVar = DBReader1.Item("IncomeAmt").ToString
-            If ExpenseAmtVar = "" Then ExpenseAmtVar = "0"
+            IncomeAmtVar = DBReader1.Item("IncomeAmt").ToString
+            If IncomeAmtVar = "" Then IncomeAmtVar = "0"
             PayPeriodVar = DBReader1.Item("PayPeriodDescription").ToString
             BudgetYearVar = DBReader1.Item("BudgetYear").ToString
             BudgetMonthVar = DBReader1.Item("BudgetMonth").ToString
@@ -119,7 +119,7 @@ Public Class RptResults2
             AndAlso ZFunctions.IsitAMatch(GlobalReportingSearchMethodSwitch, SourceOfIncomeVar, GlobalReportingSearchField) = "Y" Then
 
                 'Total the amount values that are shown in the grid. 
-                TotalAmount = TotalAmount + CDbl(ExpenseAmtVar)
+                TotalAmount = TotalAmount + CDbl(IncomeAmtVar)
 
                 'Replace the numerical Month value with actual month name
                 MonthSelectedVar = Strings.Left(BudgetMonthVar, 2)
@@ -161,7 +161,7 @@ Public Class RptResults2
                 ' The amount is stored already rounded to whole units, while the total above adds
                 ' the unrounded value. For example, 1234.56 shows as "1,235" in the grid but adds
                 ' 1234.56 to the total.
-                InternalSearchResults2GridTable(RecordNumberVar, 4) = FormatNumber(ExpenseAmtVar, 0)
+                InternalSearchResults2GridTable(RecordNumberVar, 4) = FormatNumber(IncomeAmtVar, 0)
                 ' The record ID goes into the hidden ID column, so each row can be traced back to
                 ' its Budget record.
                 InternalSearchResults2GridTable(RecordNumberVar, 5) = RecIDVar
@@ -207,10 +207,10 @@ Public Class RptResults2
             ReplaceAllButton.Visible = True
             lblScaryMessage.Visible = True
             For RecCounter As Integer = 0 To RecordNumberVar - 1
-                ExpenseAmtDisplay = FormatNumber(InternalSearchResults2GridTable(RecCounter, 4), 0)
+                IncomeAmtDisplay = FormatNumber(InternalSearchResults2GridTable(RecCounter, 4), 0)
                 Dim TheRows() As String = {InternalSearchResults2GridTable(RecCounter, 0), InternalSearchResults2GridTable(RecCounter, 1), _
                InternalSearchResults2GridTable(RecCounter, 2), InternalSearchResults2GridTable(RecCounter, 3), _
-               ExpenseAmtDisplay, InternalSearchResults2GridTable(RecCounter, 5)}
+               IncomeAmtDisplay, InternalSearchResults2GridTable(RecCounter, 5)}
                 SearchResults2Grid.Rows.Add(TheRows)
             Next
         End If

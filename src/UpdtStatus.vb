@@ -37,13 +37,13 @@ Public Class UpdtStatus
         Dim connectstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mainform.GlobalDatabaseUNCName
         Dim con As New OleDbConnection(connectstring)
         Dim cmd As OleDbCommand
-        Dim insertstring As String
+        Dim updatestring As String
         con.Open()
 
         ' lblPassID must hold the numeric record ID before Update is clicked; otherwise CInt
         ' throws outside the Try.
-        insertstring = "UPDATE Budget SET ExpenseStatus = '" & ExpStatusEnter & "' where (ID = " & CInt(lblPassID.Text) & ")"
-        cmd = New OleDbCommand(insertstring, con)
+        updatestring = "UPDATE Budget SET ExpenseStatus = '" & ExpStatusEnter & "' where (ID = " & CInt(lblPassID.Text) & ")"
+        cmd = New OleDbCommand(updatestring, con)
         Try
             cmd.ExecuteNonQuery()
         Catch Excep As Exception

@@ -14,8 +14,8 @@ Public Class ZFunctions
         Dim TestEditValueLength As Integer
         Dim AllowedEditChars(256) As String
         Dim TestAlphaNumericString As String
-        Dim AllowedAlphabetics As String = "0123456789"
-        Dim AllowedNumerics As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        Dim AllowedNumerics As String = "0123456789"
+        Dim AllowedAlphabetics As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
 
         'Initialize...
         InputDataField = Trim(InputDataField)
@@ -34,14 +34,14 @@ Public Class ZFunctions
         EditCharsCounter = 1
         If AllowAlphabetics = "Y" Then
             For Counter = 1 To 26 Step +1
-                TestAlphaNumericString = Mid(AllowedNumerics, Counter, 1)
+                TestAlphaNumericString = Mid(AllowedAlphabetics, Counter, 1)
                 AllowedEditChars(EditCharsCounter) = TestAlphaNumericString
                 EditCharsCounter += 1
             Next Counter
         End If
         If AllowNumerics = "Y" Then
             For Counter = 1 To 10 Step +1
-                TestAlphaNumericString = Mid(AllowedAlphabetics, Counter, 1)
+                TestAlphaNumericString = Mid(AllowedNumerics, Counter, 1)
                 AllowedEditChars(EditCharsCounter) = TestAlphaNumericString
                 EditCharsCounter += 1
             Next Counter
