@@ -74,7 +74,7 @@ Public Class ConfigTemplates
         TemplateIncomeArray(2, 0) = txtTemplateIncomeDesc2.Text
         TemplateIncomeArray(2, 1) = txtTemplateIncomeAmt2.Text
 
-        'THIS IS DONE 'EXPENSE DESCRS PROPERLY FORMATTED?
+        'EXPENSE DESCRS PROPERLY FORMATTED?
         For i As Integer = 1 To 13
             TemplateExpenseDesc = Trim$(TemplateExpensesArray(i, 0))
             If Len(TemplateExpenseDesc) > 0 Then
@@ -105,7 +105,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE INCOME DESCRS PROPERLY FORMATTED?
+        'INCOME DESCRS PROPERLY FORMATTED?
         For i As Integer = 1 To 2
             TemplateIncomeDesc = Trim$(TemplateIncomeArray(i, 0))
             If Len(TemplateIncomeDesc) > 0 Then
@@ -119,7 +119,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE INCOME AMOUNTS PROPERLY FORMATTED?
+        'INCOME AMOUNTS PROPERLY FORMATTED?
         For i As Integer = 1 To 2
             TemplateIncomeAmt = Trim$(TemplateIncomeArray(i, 1))
             If Len(TemplateIncomeAmt) > 0 Then
@@ -133,7 +133,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE 'EXPENSE DESCRS PRESENT FOR EXPENSE AMTS?
+        'EXPENSE DESCRS PRESENT FOR EXPENSE AMTS?
         For i As Integer = 1 To 13
             ' A description needs an amount on the same line. The amount's format was already
             ' checked above.
@@ -147,7 +147,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE 'EXPENSE AMTS PRESENT FOR EXPENSE DESCR?
+        'EXPENSE AMTS PRESENT FOR EXPENSE DESCR?
         For i As Integer = 1 To 13
             ' This loop is reached only when every non-blank amount has passed its edit, so
             ' FormatCurrency gets checked text.
@@ -164,7 +164,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE INCOME DESCRS PRESENT FOR INCOME AMTS?
+        'INCOME DESCRS PRESENT FOR INCOME AMTS?
         For i As Integer = 1 To 2
             TemplateIncomeDesc = Trim$(TemplateIncomeArray(i, 0))
             If Len(TemplateIncomeDesc) > 0 Then
@@ -176,7 +176,7 @@ Public Class ConfigTemplates
             End If
         Next
 
-        'THIS IS DONE INCOME AMTS PRESENT FOR INCOME DESCR?
+        'INCOME AMTS PRESENT FOR INCOME DESCR?
         For i As Integer = 1 To 2
             TemplateIncomeAmt = Trim$(TemplateIncomeArray(i, 1))
             If Len(TemplateIncomeAmt) > 0 Then
@@ -318,7 +318,6 @@ Public Class ConfigTemplates
             TemplateExpensesArray(i, 1) = ""
         Next
 
-        ' THIS IS DONE
         'READ THE BUDGET TEMPLATE RECORDS FOR EXPENSES
         MyConnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mainform.GlobalDatabaseUNCName
         MyConnection = New OleDbConnection(MyConnString)
@@ -381,7 +380,6 @@ Public Class ConfigTemplates
             TemplateIncomeArray(i, 1) = ""
         Next
 
-        ' THIS IS DONE
         'READ THE BUDGET TEMPLATE RECORDS FOR INCOME
         MyConnString1 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mainform.GlobalDatabaseUNCName
         MyConnection1 = New OleDbConnection(MyConnString1)
