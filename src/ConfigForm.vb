@@ -76,7 +76,7 @@ Public Class ConfigForm
         ocmd = New OleDbCommand(strSQL, oDbConn)
         ' UserNumber is passed as text, matching the quoted '1' and '2' in the renumbering query
         ' below.
-        ocmd.Parameters.AddWithValue("UserNumber", CStr(GlobalSelectedUserNumber) & "")
+        ocmd.Parameters.AddWithValue("UserNumber", GlobalSelectedUserNumber & "")
         ocmd.ExecuteNonQuery()
         oDbConn.Close()
 

@@ -1,4 +1,3 @@
-Imports System
 ''' <summary>
 ''' One pay period's budget, chosen through the GlobalSelected* values. Every add, change or back
 ''' action closes this form and shows another form's default instance. Deletes, clears and template
@@ -145,13 +144,13 @@ Public Class DisplayBudget
         ' 3 income rows the loop runs over 0 to 2 and the Total row lands at index 3.
         For r = 0 To r - 1
             IncAmt2 = FormatNumber(iIncome(r, 1), 0)
-            Dim row(0 To 2) As String
+            Dim row As String()
             row = {iIncome(r, 0), IncAmt2, iIncome(r, 2)}
             IncomeGrid.Rows.Add(row)
         Next r
 
         ' Now make the total row, with special processing indicator
-        Dim srow(0 To 2) As String
+        Dim srow As String()
         ' "NOPROCESS" in the hidden ID column marks a row that is not a database record. The
         ' click, change and delete handlers test for it before treating that column as an ID.
         srow = {"Total", FormatNumber(GlobalTotalIncomeAmt, 0), "NOPROCESS"}
@@ -309,7 +308,7 @@ Public Class DisplayBudget
 
         For r = 0 To r - 1
             ExpAmt2 = FormatNumber(iExpenses(r, 2), 0)
-            Dim row(0 To 3) As String
+            Dim row As String()
             row = {iExpenses(r, 0), iExpenses(r, 1), ExpAmt2, iExpenses(r, 3)}
             ExpensesGrid.Rows.Add(row)
 
@@ -325,7 +324,7 @@ Public Class DisplayBudget
         RemAmt = GlobalTotalIncomeAmt - ExpenseTotal
         ' Remaining is income minus expenses, e.g. 3,000 - 2,200 = 800, and a negative result is
         ' shown in red. It reads GlobalTotalIncomeAmt, so LoadIncomeArray must have run first.
-        Dim srow2(0 To 3) As String
+        Dim srow2 As String()
         ' After the loop, r equals the number of expense rows. This Remaining row therefore lands
         ' at index r and the Total row at r + 1, and the cell styling below relies on that order.
         srow2 = {"Z-Remaining", "N/A", FormatNumber(RemAmt, 0), "NOPROCESS"}
@@ -344,7 +343,7 @@ Public Class DisplayBudget
         TotalRowAmt = ExpenseTotal + RemAmt
             ' ExpenseTotal + RemAmt always equals GlobalTotalIncomeAmt, so this row shows total
             ' income. For example, expenses of 2,200 plus a remaining 800 give 3,000.
-            Dim srow(0 To 3) As String
+            Dim srow As String()
             srow = {"Total", "N/A", FormatNumber(TotalRowAmt, 0), "NOPROCESS"}
             ExpensesGrid.Rows.Add(srow)
 
@@ -767,10 +766,8 @@ ConfirmedDelete:
         Dim CurrCell As Integer = ExpensesGrid.CurrentCell.ColumnIndex
         Dim CurrText As String
         CurrText = Trim(ExpensesGrid.CurrentCell.Value)
-        Dim s As Integer
-        s = ExpensesGrid.CurrentRow.Index
 
-        If ExpensesGrid(3, s).Value = "NOPROCESS" Then Exit Sub
+        If ExpensesGrid(3, R).Value = "NOPROCESS" Then Exit Sub
 
         Dim ID As Integer
         ID = ExpensesGrid(3, R).Value
@@ -834,10 +831,8 @@ ConfirmedDelete:
         Dim CurrCell As Integer = IncomeGrid.CurrentCell.ColumnIndex
         Dim CurrText As String
         CurrText = Trim(IncomeGrid.CurrentCell.Value)
-        Dim s As Integer
-        s = IncomeGrid.CurrentRow.Index
 
-        If IncomeGrid(2, s).Value = "NOPROCESS" Then Exit Sub
+        If IncomeGrid(2, R).Value = "NOPROCESS" Then Exit Sub
 
         Dim ID As Integer
         ID = IncomeGrid(2, R).Value

@@ -120,15 +120,8 @@ Public Class RptResults
         ' On overflow the totals are zeroed and Replace ALL is hidden, so bulk replace cannot be
         ' opened from a truncated list.
         If rowcount > 500 Then
-            Dim row0 As String = "More than 500 records found matching your search criteria.  Refine your search."
-            Dim row1 As String = ""
-            Dim row2 As String = ""
-            Dim row3 As String = ""
-            Dim row4 As String = ""
-            Dim row5 As String = ""
-            Dim row6 As String = ""
             ' Seven values, so the message row fills every grid column, including the hidden ID.
-            Dim rows As String() = New String() {row0, row1, row2, row3, row4, row5, row6}
+            Dim rows As String() = New String() {"More than 500 records found matching your search criteria.  Refine your search.", "", "", "", "", "", ""}
 
             SearchResultsGrid.Rows.Add(rows)
             ReplaceAllButton.Visible = False
@@ -136,14 +129,7 @@ Public Class RptResults
             TotalSpent = 0
             TotalBudgeted = 0
         ElseIf rowcount = 0 Then
-            Dim row0 As String = "No records found matching your search criteria and search string"
-            Dim row1 As String = ""
-            Dim row2 As String = ""
-            Dim row3 As String = ""
-            Dim row4 As String = ""
-            Dim row5 As String = ""
-            Dim row6 As String = ""
-            Dim rows As String() = New String() {row0, row1, row2, row3, row4, row5, row6}
+            Dim rows As String() = New String() {"No records found matching your search criteria and search string", "", "", "", "", "", ""}
 
             SearchResultsGrid.Rows.Add(rows)
             ReplaceAllButton.Visible = False

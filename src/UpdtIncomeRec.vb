@@ -55,17 +55,17 @@ Public Class UpdtIncomeRec
 
         ' SelectedIndex is zero-based, so "01-January" at index 0 becomes month 1, matching the
         ' stored month numbers.
-        SelectedMonth = (MonthSelection.SelectedIndex) + 1
-        SelectedPayPeriod = (PayPeriodSelection.SelectedIndex) + 1
-        SelectedYear = (YearSelection.Text)
+        SelectedMonth = MonthSelection.SelectedIndex + 1
+        SelectedPayPeriod = PayPeriodSelection.SelectedIndex + 1
+        SelectedYear = YearSelection.Text
 
 
         'Logic performs a test comparing selected display Month, pay period and Year values. If ANY of the values are changed then it will
         'need to reload the record following the update
         If CurrentSelectedMonth = SelectedMonth And CurrentSelectedPayPeriod = SelectedPayPeriod And CurrentSelectedYear = SelectedYear Then
         Else
-            ' Style 4 shows Yes and No buttons only, so the update goes ahead only after Yes.
-            Select Case MsgBox("Did you intend to change the month, pay period or year?", 4, "Changing Pay Period")
+            ' YesNo shows Yes and No buttons only, so the update goes ahead only after Yes.
+            Select Case MsgBox("Did you intend to change the month, pay period or year?", MsgBoxStyle.YesNo, "Changing Pay Period")
                 Case MsgBoxResult.Yes
                     'If any of these values have changed then set up the correct DATEs  and related PayPeriodDescription values
                     'using the values that were stored in the Budget Display arrays when the form was loaded.

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports Microsoft.Win32
 
 
 Public Class UpdtStatus

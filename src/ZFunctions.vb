@@ -1,8 +1,6 @@
 Imports System.Data.OleDb
 
-Imports System
 Imports System.IO
-Imports System.Text
 Imports System.Security.Cryptography
 
 Public Class ZFunctions
