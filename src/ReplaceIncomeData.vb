@@ -9,16 +9,16 @@ Public Class ReplaceIncomeData
 
     Private Sub ReplaceALLButton_Click(sender As Object, e As EventArgs) Handles ReplaceALLButton.Click
         'Replace all matches with new source of income and/or amount or allow for user error and replace only source of income (or just amount)
-        Dim SNewIncomeDescription As String = Trim(txtNewIncomeDescription.Text)
+        Dim NewIncomeDescription As String = Trim(txtNewIncomeDescription.Text)
         Dim NewIncomeAmt As String = Trim(txtNewIncomeAmt.Text)
         Dim NewDataFlag As String
         ' Both values are trimmed first, so a field holding only spaces counts as blank.
-        If Len(SNewIncomeDescription) < 1 And Len(NewIncomeAmt) < 1 Then
+        If Len(NewIncomeDescription) < 1 And Len(NewIncomeAmt) < 1 Then
             MsgBox("You may not leave BOTH fields blank. ")
             Exit Sub
         End If
-        If Len(SNewIncomeDescription) > 0 Then
-            If ZFunctions.AllPurposeEdit(SNewIncomeDescription, 3, 60, "Y", "Y", " !&#$()-_.,/?'") <> "Y" Then
+        If Len(NewIncomeDescription) > 0 Then
+            If ZFunctions.AllPurposeEdit(NewIncomeDescription, 3, 60, "Y", "Y", " !&#$()-_.,/?'") <> "Y" Then
                 MsgBox("Invalid source of income (too short or contains invalid characters)")
                 Exit Sub
             Else
@@ -35,15 +35,15 @@ Public Class ReplaceIncomeData
         End If
         ' Each passing check overwrites the flag, so with both fields filled the amount check
         ' leaves "A"; this sets "B" so both columns are updated.
-        If Len(SNewIncomeDescription) > 0 And Len(NewIncomeAmt) > 0 Then
+        If Len(NewIncomeDescription) > 0 And Len(NewIncomeAmt) > 0 Then
             NewDataFlag = "B"
         End If
-        Dim BudgetiD2 As Integer
+        Dim BudgetID As Integer
         Dim connectionstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mainform.GlobalDatabaseUNCName
-        For nS1 = 0 To mainform.NumberOfSearchResults2Found - 1
+        For i = 0 To mainform.NumberOfSearchResults2Found - 1
             ' Column 5 of the search results holds the Budget record ID; with zero results the
             ' loop runs no updates.
-            BudgetiD2 = CInt(mainform.InternalSearchResults2GridTable(nS1, 5))
+            BudgetID = CInt(mainform.InternalSearchResults2GridTable(i, 5))
             Dim sSQLQuery As String
             Dim objConnection As New System.Data.OleDb.OleDbConnection(connectionstring)
             objConnection.Open()
@@ -57,14 +57,14 @@ Public Class ReplaceIncomeData
             End If
             Dim objCommand As New System.Data.OleDb.OleDbCommand(sSQLQuery, objConnection)
             If NewDataFlag <> "A" Then
-                objCommand.Parameters.AddWithValue("@IncomeDescription", SNewIncomeDescription)
+                objCommand.Parameters.AddWithValue("@IncomeDescription", NewIncomeDescription)
             End If
             If NewDataFlag = "B" Or NewDataFlag = "A" Then
                 objCommand.Parameters.AddWithValue("@IncomeAmt", NewIncomeAmt)
             End If
             ' OleDb ignores parameter names and binds by position, so parameters must be added in
             ' the same order as the ? marks: description, amount, then ID.
-            objCommand.Parameters.AddWithValue("@ID", BudgetiD2)
+            objCommand.Parameters.AddWithValue("@ID", BudgetID)
             Try
                 objCommand.ExecuteNonQuery()
             Finally

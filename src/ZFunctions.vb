@@ -190,7 +190,7 @@ Public Class ZFunctions
     Public Function IsWithinTimePeriod(ByVal TimeframeSwitch As String, ByVal BudgetYear As String, ByVal BudgetMonth As String, ByVal CustomFromYear As String, ByVal CustomFromMonth As String, ByVal CustomThruYear As String, ByVal CustomThruMonth As String) As String
 
         'Initialize...
-        Dim InSeachPeriod As String
+        Dim InSearchPeriod As String
 
         '---> If searching by ALL budget dates...
         If TimeframeSwitch = "S1" Then
@@ -235,12 +235,12 @@ Public Class ZFunctions
         CustomThruYYYYMM = CInt(CustomThruYear & CustomThruMonth)
 
         If TestBudgetYearMonth >= CustomFromYYYYMM And TestBudgetYearMonth <= CustomThruYYYYMM Then
-            InSeachPeriod = "Y"
+            InSearchPeriod = "Y"
         Else
-            InSeachPeriod = "N"
+            InSearchPeriod = "N"
         End If
 
-        Return InSeachPeriod
+        Return InSearchPeriod
 
     End Function
 
