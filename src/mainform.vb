@@ -201,16 +201,16 @@ Public Class mainform
 
     Private Sub UserManualButton_Click(sender As Object, e As EventArgs) Handles UserManualButton.Click
 
-        Dim GlobalDatabaseUserManualFileName As String
+        Dim UserManualFileName As String
 
-        GlobalDatabaseUserManualFileName = System.IO.Directory.GetCurrentDirectory() & "\MyBudgetsManual.PDF"
+        UserManualFileName = System.IO.Directory.GetCurrentDirectory() & "\MyBudgetsManual.PDF"
         ' At a drive root the working directory ends in "\", so "C:\" & "\MyBudgetsManual.PDF"
         ' gives "C:\\MyBudgetsManual.PDF". This line collapses it to "C:\MyBudgetsManual.PDF",
         ' past the first character, so a share's leading "\\" stays.
-        GlobalDatabaseUserManualFileName = Strings.Left(GlobalDatabaseUserManualFileName, 1) & Replace(Mid(GlobalDatabaseUserManualFileName, 2), "\\", "\")
-        If My.Computer.FileSystem.FileExists(GlobalDatabaseUserManualFileName) Then
+        UserManualFileName = Strings.Left(UserManualFileName, 1) & Replace(Mid(UserManualFileName, 2), "\\", "\")
+        If My.Computer.FileSystem.FileExists(UserManualFileName) Then
             ' The file URI is passed to the shell, which opens it with the default PDF handler.
-            Process.Start("file://" & GlobalDatabaseUserManualFileName)
+            Process.Start("file://" & UserManualFileName)
         Else
             MsgBox("MyBudgets User Manual is not found in the current directory")
         End If
